@@ -137,8 +137,8 @@ Public Class Form1
                 sel(0) = st.Substring(0, j)
                 sel(2) = st.Substring(j + 1) ' after
                 sel(3) = False
-                l = l + 1
                 sel(4) = l
+                l = l + 1
                 DaSet1.DaTbl1.Rows.Add(sel)
             End If
 
