@@ -55,96 +55,104 @@ Public Class Form1
 
         Dim dr As System.Array
         Dim sr As IO.StreamReader = New IO.StreamReader(fil1)
+        Dim wr As IO.StreamWriter = Nothing
+        Dim sr1 As IO.StreamReader = Nothing
+        ' The readers and the log writer are closed in Finally as well, so a line without "|"
+        ' or a short path does not leave the files locked.
+        Try
 
-        ' DirName must run before the log writer opens, because it sets filo.
-        DirName()
+            ' DirName must run before the log writer opens, because it sets filo.
+            DirName()
 
-        Dim wr As IO.StreamWriter
-        Dim sr1 As IO.StreamReader
-        Dim hit As Integer
-        Dim row As System.Data.DataRow
-        ' Appends, so each load adds to the log; a blank line separates runs.
-        wr = New IO.StreamWriter(filo, True) ' + append
+            Dim hit As Integer
+            Dim row As System.Data.DataRow
+            ' Appends, so each load adds to the log; a blank line separates runs.
+            wr = New IO.StreamWriter(filo, True) ' + append
 
-        TSLabel1.Text = " Подождите... обработка "
-        StatusStrip1.Refresh()
+            TSLabel1.Text = " Подождите... обработка "
+            StatusStrip1.Refresh()
 
-        ' Clearing first keeps a second load from merging with rows from the previous one.
-        DaSet1.DaTbl1.Clear()  'сначала очищаем нашу таблицу 
-        ' Case-sensitive so IDs that differ only in letter case stay separate rows.
-        DaSet1.DaTbl1.CaseSensitive = True
+            ' Clearing first keeps a second load from merging with rows from the previous one.
+            DaSet1.DaTbl1.Clear()  'сначала очищаем нашу таблицу 
+            ' Case-sensitive so IDs that differ only in letter case stay separate rows.
+            DaSet1.DaTbl1.CaseSensitive = True
 
-        Dim j As Integer = 0
-        Dim str5 As String
-        Dim st As String = sr.ReadLine()
-        Dim k As Integer = 1 'счетчик строк
-        Dim l As Integer = 1
+            Dim j As Integer = 0
+            Dim str5 As String
+            Dim st As String = sr.ReadLine()
+            Dim k As Integer = 1 'счетчик строк
+            Dim l As Integer = 1
 
-        Dim str2, str3 As String
-        Dim sel As DataRow
-        ' Reading stops at end of file or at the first empty line, and later lines are ignored.
-        Do Until st = ""
-            ' Splits at the last "|", so an ID may contain "|" but the text may not. A line
-            ' without "|" makes Substring throw.
-            j = st.LastIndexOf("|")
-            sel = DaSet1.DaTbl1.NewRow
-            sel(0) = st.Substring(0, j) 'part before 
-            sel(1) = st.Substring(j + 1) ' after
-            sel(3) = False
-            sel(4) = l
-            str2 = st.Substring(0, j) 'part before 
-            ' Quotes are doubled for the Select filter, e.g. ID a'b becomes ID='a''b'.
-            str3 = "ID='" & str2.Replace("'", "''") & "'"
-            dr = DaSet1.DaTbl1.Select(str3)
-            ' GetUpperBound is -1 for an empty result, meaning the ID is new.
-            hit = dr.GetUpperBound(0)
-            If hit = -1 Then
-                DaSet1.DaTbl1.Rows.Add(sel)
-                l = l + 1
-            Else
-                ' Only the first occurrence of an ID is kept. Later ones go to the log with their
-                ' line number k.
-                str5 = ("en\" & fil1.Substring(fil1.LastIndexOf("\") + 1) & " str:" & Str(k) & " - " & sel(0).ToString() & "->" & sel(1).ToString())
-                wr.WriteLine(str5)
-            End If
-            st = sr.ReadLine
-            k = k + 1
-        Loop
-        sr.Close()
-        wr.WriteLine("  ") 'разделяющая строка
-        wr.Close()
-        'конец проверка дублирующих строчек
-        '=================================================================
-
-        'сохраняем загрузку нашего файла перевода
-        sr1 = New IO.StreamReader(fil2)
-
-        st = sr1.ReadLine()
-        Do Until st = "" 'пока пустая строка - загружаем строки
-            j = st.LastIndexOf("|")
-            str2 = st.Substring(0, j) 'part before 
-            str3 = "ID='" & str2.Replace("'", "''") & "'" 'частичная ид-ка строки 
-            dr = DaSet1.DaTbl1.Select(str3)
-            hit = dr.GetUpperBound(0)
-            If hit > -1 Then ' - т.е. найден. 
-                ' Only the first matching row takes the translation, and it is marked for saving.
-                row = dr(0)
-                row(2) = st.Substring(j + 1) ' after
-                row(3) = True
-            Else
-                ' An ID found only in the translation gets a row with no source, left unmarked.
-                sel = DaSet1.DaTbl1.NewRow ' new select
-                sel(0) = st.Substring(0, j)
-                sel(2) = st.Substring(j + 1) ' after
+            Dim str2, str3 As String
+            Dim sel As DataRow
+            ' Reading stops at end of file or at the first empty line, and later lines are ignored.
+            Do Until st = ""
+                ' Splits at the last "|", so an ID may contain "|" but the text may not. A line
+                ' without "|" makes Substring throw.
+                j = st.LastIndexOf("|")
+                sel = DaSet1.DaTbl1.NewRow
+                sel(0) = st.Substring(0, j) 'part before 
+                sel(1) = st.Substring(j + 1) ' after
                 sel(3) = False
                 sel(4) = l
-                l = l + 1
-                DaSet1.DaTbl1.Rows.Add(sel)
-            End If
+                str2 = st.Substring(0, j) 'part before 
+                ' Quotes are doubled for the Select filter, e.g. ID a'b becomes ID='a''b'.
+                str3 = "ID='" & str2.Replace("'", "''") & "'"
+                dr = DaSet1.DaTbl1.Select(str3)
+                ' GetUpperBound is -1 for an empty result, meaning the ID is new.
+                hit = dr.GetUpperBound(0)
+                If hit = -1 Then
+                    DaSet1.DaTbl1.Rows.Add(sel)
+                    l = l + 1
+                Else
+                    ' Only the first occurrence of an ID is kept. Later ones go to the log with their
+                    ' line number k.
+                    str5 = ("en\" & fil1.Substring(fil1.LastIndexOf("\") + 1) & " str:" & Str(k) & " - " & sel(0).ToString() & "->" & sel(1).ToString())
+                    wr.WriteLine(str5)
+                End If
+                st = sr.ReadLine
+                k = k + 1
+            Loop
+            sr.Close()
+            wr.WriteLine("  ") 'разделяющая строка
+            wr.Close()
+            'конец проверка дублирующих строчек
+            '=================================================================
 
-            st = sr1.ReadLine
-        Loop
-        sr1.Close()
+            'сохраняем загрузку нашего файла перевода
+            sr1 = New IO.StreamReader(fil2)
+
+            st = sr1.ReadLine()
+            Do Until st = "" 'пока пустая строка - загружаем строки
+                j = st.LastIndexOf("|")
+                str2 = st.Substring(0, j) 'part before 
+                str3 = "ID='" & str2.Replace("'", "''") & "'" 'частичная ид-ка строки 
+                dr = DaSet1.DaTbl1.Select(str3)
+                hit = dr.GetUpperBound(0)
+                If hit > -1 Then ' - т.е. найден. 
+                    ' Only the first matching row takes the translation, and it is marked for saving.
+                    row = dr(0)
+                    row(2) = st.Substring(j + 1) ' after
+                    row(3) = True
+                Else
+                    ' An ID found only in the translation gets a row with no source, left unmarked.
+                    sel = DaSet1.DaTbl1.NewRow ' new select
+                    sel(0) = st.Substring(0, j)
+                    sel(2) = st.Substring(j + 1) ' after
+                    sel(3) = False
+                    sel(4) = l
+                    l = l + 1
+                    DaSet1.DaTbl1.Rows.Add(sel)
+                End If
+
+                st = sr1.ReadLine
+            Loop
+            sr1.Close()
+        Finally
+            sr.Close()
+            If wr IsNot Nothing Then wr.Close()
+            If sr1 IsNot Nothing Then sr1.Close()
+        End Try
         '------------------------------------------------------------
         'конец загрузки  - проверки
         '-----------------------------------------------------------
