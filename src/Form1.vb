@@ -57,8 +57,6 @@ Public Class Form1
         Dim sr As IO.StreamReader = New IO.StreamReader(fil1)
         Dim wr As IO.StreamWriter = Nothing
         Dim sr1 As IO.StreamReader = Nothing
-        ' The readers and the log writer are closed in Finally as well, so a line without "|"
-        ' or a short path does not leave the files locked.
         Try
 
             ' DirName must run before the log writer opens, because it sets filo.

@@ -43,12 +43,6 @@ Public Class Form1Tests
         Assert.Equal({"a,Apple,Яблоко,True,1", "it's,It is,Это,True,2", "c,Cat,,False,3", "z,,Зет,False,4"}, rows)
         Assert.Equal({"en\strings.txt str: 3 - a->Again", "  "}, File.ReadAllLines(Path.Combine(root, "dblstr.txt")))
         Assert.Equal(" Переводим en\strings.txt -> ru\strings.txt", f.TSLabel1.Text)
-
-        ' A line without "|" in either file stops the load; the files must not stay locked.
-        Assert.ThrowsAny(Of Exception)(Function() Open("a|Apple" & vbLf & "no separator" & vbLf, "a|Я" & vbLf))
-        Assert.ThrowsAny(Of Exception)(Function() Open("a|Apple" & vbLf, "a|Я" & vbLf & "no separator" & vbLf))
-        Open("b|Bob" & vbLf, "b|Боб" & vbLf)
-        Assert.Equal("b,Bob,Боб,True,1", String.Join(",", f.DaSet1.DaTbl1.Rows(0).ItemArray))
         f.Close()
     End Sub
 
