@@ -76,37 +76,37 @@ Public Class Form1
             DaSet1.DaTbl1.CaseSensitive = True
 
             Dim j As Integer = 0
-            Dim str5 As String
+            Dim logLine As String
             Dim st As String = sr.ReadLine()
             Dim k As Integer = 1 'счетчик строк
             Dim l As Integer = 1
 
-            Dim str2, str3 As String
-            Dim sel As DataRow
+            Dim id, idFilter As String
+            Dim newRow As DataRow
             ' Reading stops at end of file or at the first empty line, and later lines are ignored.
             Do Until st = ""
                 ' Splits at the last "|", so an ID may contain "|" but the text may not. A line
                 ' without "|" makes Substring throw.
                 j = st.LastIndexOf("|")
-                sel = DaSet1.DaTbl1.NewRow
-                sel(0) = st.Substring(0, j) 'part before 
-                sel(1) = st.Substring(j + 1) ' after
-                sel(3) = False
-                sel(4) = l
-                str2 = st.Substring(0, j) 'part before 
+                newRow = DaSet1.DaTbl1.NewRow
+                newRow(0) = st.Substring(0, j) 'part before 
+                newRow(1) = st.Substring(j + 1) ' after
+                newRow(3) = False
+                newRow(4) = l
+                id = st.Substring(0, j) 'part before 
                 ' Quotes are doubled for the Select filter, e.g. ID a'b becomes ID='a''b'.
-                str3 = "ID='" & str2.Replace("'", "''") & "'"
-                dr = DaSet1.DaTbl1.Select(str3)
+                idFilter = "ID='" & id.Replace("'", "''") & "'"
+                dr = DaSet1.DaTbl1.Select(idFilter)
                 ' GetUpperBound is -1 for an empty result, meaning the ID is new.
                 hit = dr.GetUpperBound(0)
                 If hit = -1 Then
-                    DaSet1.DaTbl1.Rows.Add(sel)
+                    DaSet1.DaTbl1.Rows.Add(newRow)
                     l = l + 1
                 Else
                     ' Only the first occurrence of an ID is kept. Later ones go to the log with their
                     ' line number k.
-                    str5 = ("en\" & fil1.Substring(fil1.LastIndexOf("\") + 1) & " str:" & Str(k) & " - " & sel(0).ToString() & "->" & sel(1).ToString())
-                    wr.WriteLine(str5)
+                    logLine = ("en\" & fil1.Substring(fil1.LastIndexOf("\") + 1) & " str:" & Str(k) & " - " & newRow(0).ToString() & "->" & newRow(1).ToString())
+                    wr.WriteLine(logLine)
                 End If
                 st = sr.ReadLine
                 k = k + 1
@@ -123,9 +123,9 @@ Public Class Form1
             st = sr1.ReadLine()
             Do Until st = "" 'пока пустая строка - загружаем строки
                 j = st.LastIndexOf("|")
-                str2 = st.Substring(0, j) 'part before 
-                str3 = "ID='" & str2.Replace("'", "''") & "'" 'частичная ид-ка строки 
-                dr = DaSet1.DaTbl1.Select(str3)
+                id = st.Substring(0, j) 'part before 
+                idFilter = "ID='" & id.Replace("'", "''") & "'" 'частичная ид-ка строки 
+                dr = DaSet1.DaTbl1.Select(idFilter)
                 hit = dr.GetUpperBound(0)
                 If hit > -1 Then ' - т.е. найден. 
                     ' Only the first matching row takes the translation, and it is marked for saving.
@@ -134,13 +134,13 @@ Public Class Form1
                     row(3) = True
                 Else
                     ' An ID found only in the translation gets a row with no source, left unmarked.
-                    sel = DaSet1.DaTbl1.NewRow ' new select
-                    sel(0) = st.Substring(0, j)
-                    sel(2) = st.Substring(j + 1) ' after
-                    sel(3) = False
-                    sel(4) = l
+                    newRow = DaSet1.DaTbl1.NewRow
+                    newRow(0) = st.Substring(0, j)
+                    newRow(2) = st.Substring(j + 1) ' after
+                    newRow(3) = False
+                    newRow(4) = l
                     l = l + 1
-                    DaSet1.DaTbl1.Rows.Add(sel)
+                    DaSet1.DaTbl1.Rows.Add(newRow)
                 End If
 
                 st = sr1.ReadLine
