@@ -168,9 +168,9 @@ Public Class Form1
 
     Private Sub SavP()
 
-        Dim par1 As DataRow
+        Dim row As DataRow
         Dim i As Integer
-        Dim bc As Integer 'backup счетчик
+        Dim rowCount As Integer
 
         '------------------Бложка сохранения
         Dim filbak As String
@@ -190,16 +190,16 @@ Public Class Form1
         Dim delm As String
         delm = "|"
 
-        Dim st4 As String
-        bc = DaSet1.DaTbl1.Rows.Count
-        For i = 0 To bc - 1
-            par1 = DaSet1.DaTbl1.Rows(i)
-            st4 = ""
+        Dim line As String
+        rowCount = DaSet1.DaTbl1.Rows.Count
+        For i = 0 To rowCount - 1
+            row = DaSet1.DaTbl1.Rows(i)
+            line = ""
             ' Only checked rows are written, in table order, as ID|translation, the same format
             ' the load reads.
-            If par1.Item(3) Then ' проверяем, стоит ли в галочке
-                st4 = par1.Item(0).ToString() & delm & par1.Item(2).ToString()
-                sw.WriteLine(st4)
+            If row.Item(3) Then ' проверяем, стоит ли в галочке
+                line = row.Item(0).ToString() & delm & row.Item(2).ToString()
+                sw.WriteLine(line)
             End If
         Next i
 
